@@ -1,4 +1,4 @@
-Module Functions
+Public Module Functions
     Public Function DecToHex(DecNum As Double) As String
         On Error Resume Next
         ' BeginComponent
@@ -11,6 +11,7 @@ Module Functions
         ' - DecToHex: o'nlik sanoq sistemasidagi songa mos shu sonning o'n oltilik ko'rinishi
         ' EndComponent
         Dim num As Integer
+        Dim HexStr As String
         HexStr = ""
         Do While DecNum <> 0
             num = DecNum Mod 16
