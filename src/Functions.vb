@@ -1,6 +1,5 @@
 Public Module Functions
     Public Function DecToHex(DecNum As Double) As String
-        On Error Resume Next
         ' BeginComponent
         ' Amacl: Faol adadli sonni o'n oltilikka o'giruvchi
 
@@ -40,10 +39,10 @@ Public Module Functions
         ' Chiquvchi parametrlar
         ' HexToDec: o'nlik sanoq sistemasidagi songa mos shu sonning o'nlik ko'rinishi
         ' EndComponent
-        Dim DecNum As Integer = 0
+        Dim DecNum As Long = 0
 
-        ' The "&H" prefix makes CInt read the text as hexadecimal, so "1F" gives 31.
-        DecNum = CInt("&H" & HexStr)
+        ' The "&H" prefix makes CLng read the text as hexadecimal, so "1F" gives 31.
+        DecNum = CLng("&H" & HexStr)
         HexToDec = DecNum
     End Function
 
@@ -54,6 +53,8 @@ Public Module Functions
 
         first_symb = InStr(str, ">", CompareMethod.Binary) + 1
         last_symb = InStr(str, "</", CompareMethod.Binary)
+        ' No "</" after the ">": there is no text between them.
+        If last_symb < first_symb Then last_symb = first_symb
 
         ' Positions are 1-based. For "<a>hi</a>", ">" is at 3 so the text starts at 4, and "</" is
         ' at 6, giving length 2 and "hi".

@@ -27,7 +27,9 @@ Public Class FunctionsTests
     End Sub
 
     <Fact>
-    Public Sub CutStringEmptyElement()
+    Public Sub CutStringWithoutText()
         Assert.Equal("", CStr(cut_string("<r></r>")))
+        Assert.Equal("", CStr(cut_string("<r>OK")))
+        Assert.Equal("", CStr(cut_string("</r>")))
     End Sub
 End Class
